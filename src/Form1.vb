@@ -12,7 +12,7 @@ Public Class Form1
         End
     End Sub
 
-    Private Sub Panel1_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub Panel1_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
         ' Records the cursor's offset from the form's top-left corner, in screen coordinates.
         ' Example: a form at (200, 100) and the cursor at (230, 115) give x = 30, y = 15.
         x = MousePosition.X - Me.Location.X
@@ -908,7 +908,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Panel1_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub Panel1_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ' MousePosition is in screen coordinates, the same space as a top-level form's
             ' Location. Subtracting the stored offset keeps the grab point under the cursor. For
