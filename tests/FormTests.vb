@@ -1,6 +1,6 @@
 ' Uses the real Form1 under Mono on an X display as a user does: buttons are clicked, and the
-' real file dialogs and message boxes are answered with keys by xdotool, run from sh. The last line printed
-' is "N passed, N failed"; the exit code is 1 when a test fails.
+' real file dialogs and message boxes are answered with keys by xdotool, run from sh. The last
+' line printed is "N passed, N failed"; the exit code is 1 when a test fails.
 Module FormTests
     Private ReadOnly Stub As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/CONFIG.TXT"))
     Private ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "hbpro-tests-" & Guid.NewGuid().ToString("N"))
