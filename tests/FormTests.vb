@@ -240,8 +240,9 @@ Module FormTests
     Private Sub Drag()
         Dim form = Shown()
         Dim start = form.Location
-        Dim grab = form.PointToScreen(New Point(form.ClientSize.Width - 8, form.ClientSize.Height - 8))
-        Check(form.GetChildAtPoint(form.PointToClient(grab)) Is Nothing, "not the background")
+        Dim background As New Point(form.ClientSize.Width - 8, form.ClientSize.Height - 8)
+        Check(form.GetChildAtPoint(background) Is Nothing, "not the background")
+        Dim grab = form.PointToScreen(background)
         Check(Finish(Xdo($"xdotool mousemove {grab.X} {grab.Y} sleep 0.3 mousedown 1 sleep 0.3 mousemove {grab.X + 40} {grab.Y + 30} sleep 0.3 mousemove {grab.X + 80} {grab.Y + 60} sleep 0.3 mouseup 1")), "xdotool")
         Application.DoEvents()
         Check(form.Location = New Point(start.X + 80, start.Y + 60), $"moved from {start} to {form.Location}")
