@@ -185,6 +185,9 @@ Public Class Form1
                 ' Closing here releases the file handle before any save, since Save deletes and
                 ' rewrites what may be this same path.
                 objReader.Close()
+                ' Reading the last line first makes a file with too few lines fail before any
+                ' control is filled.
+                ReadLine(62, Lines)
 
                 ' One counter serves the three loops below. Each loop reassigns it, so its value
                 ' between loops is never relied on.
@@ -478,8 +481,8 @@ Public Class Form1
 
     ''' <summary>
     ''' Line numbers are 1-based, as they are counted in the file, so ReadLine(13, Lines) returns
-    ''' Lines(12). If the file has fewer than 62 lines, the first missing line throws
-    ''' ArgumentOutOfRangeException and the Catch reports a wrong file.
+    ''' Lines(12). If the file has fewer than 62 lines, the loader's first call, for line 62,
+    ''' throws ArgumentOutOfRangeException and the Catch reports a wrong file.
     ''' </summary>
     Function ReadLine(lineNumber As Integer, lines As List(Of String)) As String
         Return lines(lineNumber - 1)

@@ -19,7 +19,7 @@ Module FormTests
         Dim tests As New Dictionary(Of String, Action) From {
             {"J1 start: editors, Save and Save As disabled until a load", AddressOf Start},
             {"J2 Get File fills inputs, pairs with colours and names, and enables the form", AddressOf GetFile},
-            {"J2 Get File: a short file shows the error and stays disabled; Cancel changes nothing", AddressOf GetFileErrors},
+            {"J2 Get File: a short file shows the error and changes nothing, nor does Cancel", AddressOf GetFileErrors},
             {"J3 one pair: the pick sets the colour and the save writes it", AddressOf OnePair},
             {"J4 set all: every pair takes STEREO, then MONO, with its colour", AddressOf SetAll},
             {"J5 reset names: INPUT 01 ... INPUT 32", AddressOf ResetNames},
@@ -155,6 +155,9 @@ Module FormTests
         Ctl(loaded, "TBCN1").Text = "EDITED"
         Check(Click(loaded, "BtnGetFile", $"wait_for '^{OpenTitle}$'{vbLf}xdotool key Escape"), "dialog not cancelled")
         Check(Ctl(loaded, "TBCN1").Text = "EDITED" AndAlso Ctl(loaded, "BtnSave").Enabled, "Cancel changed the form")
+        Dim before = Settings(loaded)
+        Check(Click(loaded, "BtnGetFile", Pick(OpenTitle, shortFile) & Message), "no message for a short file after a load")
+        Check(Settings(loaded) = before, "a short file changed the loaded settings")
     End Sub
 
     Private Sub OnePair()
