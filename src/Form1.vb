@@ -8,11 +8,11 @@ Public Class Form1
     ''' <summary>
     ''' End stops the process at once, without raising FormClosing or FormClosed.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles BtnClose.Click
+    Private Sub BtnClose_Click(sender As Object, e As EventArgs) Handles BtnClose.Click
         End
     End Sub
 
-    Private Sub Panel1_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub Form1_MouseDown(sender As Object, e As MouseEventArgs) Handles MyBase.MouseDown
         ' Records the cursor's offset from the form's top-left corner, in screen coordinates.
         ' Example: a form at (200, 100) and the cursor at (230, 115) give x = 30, y = 15.
         x = MousePosition.X - Me.Location.X
@@ -157,7 +157,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles BtnGetFile.Click
+    Private Sub BtnGetFile_Click(sender As Object, e As EventArgs) Handles BtnGetFile.Click
         ' "../" is resolved against the process's current directory. RestoreDirectory puts that
         ' directory back after the dialog closes, so the relative path resolves the same way on
         ' the next open or save.
@@ -911,7 +911,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Panel1_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub Form1_MouseMove(sender As Object, e As MouseEventArgs) Handles MyBase.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ' MousePosition is in screen coordinates, the same space as a top-level form's
             ' Location. Subtracting the stored offset keeps the grab point under the cursor. For
