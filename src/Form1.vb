@@ -173,7 +173,6 @@ Public Class Form1
         If OpenFD.ShowDialog() = DialogResult.OK Then
             Try
                 Dim filename = OpenFD.FileName
-                Dim content = My.Computer.FileSystem.ReadAllText(filename)
                 Dim objReader As StreamReader
                 objReader = New StreamReader(filename)
                 Dim Lines As New List(Of String)
@@ -227,9 +226,9 @@ Public Class Form1
                 'Populate Channel Mono/Stereo Setting
                 For i = 15 To 30 'line #s to be pulled  
 
-                    Dim stringReSort As String = ReadLine(i, Lines)
-                    Dim m As Long = InStr(stringReSort, "M")
-                    Dim m1 As Long = InStr(stringReSort, "m")
+                    Dim lineText As String = ReadLine(i, Lines)
+                    Dim m As Long = InStr(lineText, "M")
+                    Dim m1 As Long = InStr(lineText, "m")
                     Select Case i
                         Case 15
                             'Channel Setting 1-2
@@ -387,81 +386,80 @@ Public Class Form1
                 ' Begin updating channel names from the file.  Get the string, remove the record # (n) and set the name to the next line.
                 For i = 31 To 62 'line #s to be pulled
 
-                    Dim stringReSort As String = ReadLine(i, Lines)
+                    Dim lineText As String = ReadLine(i, Lines)
                     ' Thirteen is the length of the prefix "CH 01 NAME = " that save writes, so
                     ' "CH 01 NAME = KICK" yields "KICK". If the save prefix changes length, this
                     ' offset must change with it. A line shorter than 13 characters makes
                     ' Substring throw, and the Catch below reports the file as wrong.
-                    Dim n As Integer = 13
-                    Dim substringReSort As String = stringReSort.Substring(n)
+                    Dim channelName As String = lineText.Substring(13)
 
                     Select Case i
                         Case 31
                             ' Text set from code is not limited by the box's MaxLength of 9, so a
                             ' longer name in the file is not cut to 9 characters.
-                            TBCN1.Text = substringReSort
+                            TBCN1.Text = channelName
                         Case 32
-                            TBCN2.Text = substringReSort
+                            TBCN2.Text = channelName
                         Case 33
-                            TBCN3.Text = substringReSort
+                            TBCN3.Text = channelName
                         Case 34
-                            TBCN4.Text = substringReSort
+                            TBCN4.Text = channelName
                         Case 35
-                            TBCN5.Text = substringReSort
+                            TBCN5.Text = channelName
                         Case 36
-                            TBCN6.Text = substringReSort
+                            TBCN6.Text = channelName
                         Case 37
-                            TBCN7.Text = substringReSort
+                            TBCN7.Text = channelName
                         Case 38
-                            TBCN8.Text = substringReSort
+                            TBCN8.Text = channelName
                         Case 39
-                            TBCN9.Text = substringReSort
+                            TBCN9.Text = channelName
                         Case 40
-                            TBCN10.Text = substringReSort
+                            TBCN10.Text = channelName
                         Case 41
-                            TBCN11.Text = substringReSort
+                            TBCN11.Text = channelName
                         Case 42
-                            TBCN12.Text = substringReSort
+                            TBCN12.Text = channelName
                         Case 43
-                            TBCN13.Text = substringReSort
+                            TBCN13.Text = channelName
                         Case 44
-                            TBCN14.Text = substringReSort
+                            TBCN14.Text = channelName
                         Case 45
-                            TBCN15.Text = substringReSort
+                            TBCN15.Text = channelName
                         Case 46
-                            TBCN16.Text = substringReSort
+                            TBCN16.Text = channelName
                         Case 47
-                            TBCN17.Text = substringReSort
+                            TBCN17.Text = channelName
                         Case 48
-                            TBCN18.Text = substringReSort
+                            TBCN18.Text = channelName
                         Case 49
-                            TBCN19.Text = substringReSort
+                            TBCN19.Text = channelName
                         Case 50
-                            TBCN20.Text = substringReSort
+                            TBCN20.Text = channelName
                         Case 51
-                            TBCN21.Text = substringReSort
+                            TBCN21.Text = channelName
                         Case 52
-                            TBCN22.Text = substringReSort
+                            TBCN22.Text = channelName
                         Case 53
-                            TBCN23.Text = substringReSort
+                            TBCN23.Text = channelName
                         Case 54
-                            TBCN24.Text = substringReSort
+                            TBCN24.Text = channelName
                         Case 55
-                            TBCN25.Text = substringReSort
+                            TBCN25.Text = channelName
                         Case 56
-                            TBCN26.Text = substringReSort
+                            TBCN26.Text = channelName
                         Case 57
-                            TBCN27.Text = substringReSort
+                            TBCN27.Text = channelName
                         Case 58
-                            TBCN28.Text = substringReSort
+                            TBCN28.Text = channelName
                         Case 59
-                            TBCN29.Text = substringReSort
+                            TBCN29.Text = channelName
                         Case 60
-                            TBCN30.Text = substringReSort
+                            TBCN30.Text = channelName
                         Case 61
-                            TBCN31.Text = substringReSort
+                            TBCN31.Text = channelName
                         Case 62
-                            TBCN32.Text = substringReSort
+                            TBCN32.Text = channelName
                     End Select
 
                 Next
