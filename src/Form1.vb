@@ -146,11 +146,11 @@ Public Class Form1
     ''' The parameter has no type, so it is an Object and ForeColor is resolved at run time. Any
     ''' object with a ForeColor may be passed.
     ''' </summary>
-    Private Sub ChangeDropDownForecolor_Red(channels)
-        channels.ForeColor = Color.Red
+    Private Sub ChangeDropDownForecolor_Red(dropDown)
+        dropDown.ForeColor = Color.Red
     End Sub
-    Private Sub ChangeDropDownForecolor_Black(channels)
-        channels.ForeColor = Color.Black
+    Private Sub ChangeDropDownForecolor_Black(dropDown)
+        dropDown.ForeColor = Color.Black
     End Sub
 
     Private Sub OpenFD_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles OpenFD.FileOk
