@@ -17,17 +17,17 @@ Module FormTests
     Sub Main()
         Directory.CreateDirectory(Work)
         Dim tests As New Dictionary(Of String, Action) From {
-            {"J1 start: editors, Save and Save As disabled until a load", AddressOf Start},
-            {"J2 Get File fills inputs, pairs with colours and names, and enables the form", AddressOf GetFile},
-            {"J2 Get File: a short file shows the error and changes nothing, nor does Cancel", AddressOf GetFileErrors},
-            {"J3 one pair: the pick sets the colour and the save writes it", AddressOf OnePair},
-            {"J4 set all: every pair takes STEREO, then MONO, with its colour", AddressOf SetAll},
-            {"J5 reset names: INPUT 01 ... INPUT 32", AddressOf ResetNames},
-            {"J6 Save over the file: header, 50 setting lines, loads back the same", AddressOf Save},
-            {"J6 Save to a new name writes nothing", AddressOf SaveNewName},
-            {"J7 Save As writes the same text to a new file, then over it", AddressOf SaveAs},
-            {"J8 Close ends the started program", AddressOf CloseEnds},
-            {"J9 drag: the borderless window follows the cursor", AddressOf Drag}}
+            {"start: editors, Save and Save As disabled until a load", AddressOf Start},
+            {"Get File fills inputs, pairs with colours and names, and enables the form", AddressOf GetFile},
+            {"Get File: a short file shows the error and changes nothing, nor does Cancel", AddressOf GetFileErrors},
+            {"one pair: the pick sets the colour and the save writes it", AddressOf OnePair},
+            {"set all: every pair takes STEREO, then MONO, with its colour", AddressOf SetAll},
+            {"reset names: INPUT 01 ... INPUT 32", AddressOf ResetNames},
+            {"Save over the file: header, 50 setting lines, loads back the same", AddressOf Save},
+            {"Save to a new name writes nothing", AddressOf SaveNewName},
+            {"Save As writes the same text to a new file, then over it", AddressOf SaveAs},
+            {"Close ends the started program", AddressOf CloseEnds},
+            {"drag: the borderless window follows the cursor", AddressOf Drag}}
         Dim passed = 0, failed = 0
         For Each test In tests
             Try
